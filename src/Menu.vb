@@ -14,10 +14,6 @@ Partial Public Class Menu
     Public Property ConfigurazioniSoftware As ConfigurazioniSoftware
     Public Property GestioneLicenza As Licenza
     Public Property frmTrial As Avvio
-    ''' <summary>
-    ''' ReadOnly: these references can be assigned only in a declaration or a constructor and never
-    ''' replaced afterwards.
-    ''' </summary>
     Private ReadOnly GestioneFile As GestioneFiles
     Private ReadOnly GestioneWeb As GestioneWeb
     Private ReadOnly btnSkin As MyButton
@@ -37,10 +33,6 @@ Partial Public Class Menu
     Private ReadOnly llRegistrazione As MyLinkLabel
     Private ReadOnly llRichiediUpgrade As MyLinkLabel
     Private ReadOnly llAppunti As MyLinkLabel
-    ''' <summary>
-    ''' Until assigned, MenuVisibile and both stop flags start False and PosSinistraAttuale starts
-    ''' at 0.
-    ''' </summary>
     Private MenuVisibile As Boolean
     Private PosSinistraAttuale As Integer
     Private _fermaTimerTrial As Boolean
